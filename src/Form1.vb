@@ -11,6 +11,7 @@ Public Class Form1
             ErrorProvider1.SetError(Me.txtNomeContato, "Informe o nome do contato.")
             Exit Sub
         End If
+        ErrorProvider1.SetError(Me.txtNomeContato, "")
 
         Try
             ' Doubling single quotes keeps a value such as a'b inside the quoted literal as a''b.
@@ -38,6 +39,7 @@ Public Class Form1
             ErrorProvider1.SetError(Me.txtLetraNomeContato, "Informe a letra do nome do contato.")
             Exit Sub
         End If
+        ErrorProvider1.SetError(Me.txtLetraNomeContato, "")
 
         Try
             ' The trailing % makes this a prefix match: "An" becomes like 'An%', and an empty
@@ -62,6 +64,7 @@ Public Class Form1
             ErrorProvider1.SetError(Me.txtContatoNome, "Informe o nome completo do contato.")
             Exit Sub
         End If
+        ErrorProvider1.SetError(Me.txtContatoNome, "")
 
         Try
             strSql = "select * from Customers Where ContactName ='" & Me.txtContatoNome.Text.Replace("'", "''") & "'"
